@@ -23,7 +23,8 @@ Public Class MainFrmTests
         File.Delete(picture)
     End Sub
 
-    ' Runs act and returns the text of the "Message" box it opens, closing it; Nothing if none opens.
+    ' Runs act and returns the text of the "Message" box it opens (Mono's MessageBoxForm keeps it in
+    ' msgbox_text), closing it; Nothing if none opens.
     Private Function Answer(act As Action) As String
         Dim said As String = Nothing
         Using closer As New Timer With {.Interval = 200}
