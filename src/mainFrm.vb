@@ -42,6 +42,7 @@ Public Class mainFrm
                 MsgBox("Not A Valid Image!", MsgBoxStyle.Exclamation, "Message")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Message")
         End Try
     End Sub
 
@@ -106,9 +107,9 @@ Public Class mainFrm
             Dim base64 As String = ";base64,"
             Dim encoded As String = """>"
             ' The MIME subtype is the file extension minus its dot, so ".png" gives
-            ' "data:image/png;base64,...". This relies on ImageLocation being set by
-            ' openImage_FileOk.
-            Dim combine As String = str & format.Substring(1) & base64 & text & encoded
+            ' "data:image/png;base64,..." and a name with no extension an empty subtype. This relies
+            ' on ImageLocation being set by openImage_FileOk.
+            Dim combine As String = str & Mid(format, 2) & base64 & text & encoded
             My.Computer.Clipboard.SetText(combine)
             MsgBox("Embed Code Copied.", MsgBoxStyle.Information, "Message")
         Else

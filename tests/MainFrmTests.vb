@@ -102,6 +102,13 @@ Public Class MainFrmTests
         Click(frm.btnConvert)
         Assert.Equal("Embed Code Copied.", Click(frm.btnHtml))
         Assert.Equal("<img src=""data:image/png;base64," & frm.txtResult.Text & """>", Clipboard.GetText())
+
+        Dim bare As String = Path.Combine(Path.GetTempPath(), "NordeTra")
+        File.Copy(picture, bare, True)
+        Browse(bare)
+        Assert.Equal("Embed Code Copied.", Click(frm.btnHtml))
+        Assert.Equal("<img src=""data:image/;base64," & frm.txtResult.Text & """>", Clipboard.GetText())
+        File.Delete(bare)
     End Sub
 
     <Fact>
