@@ -13,10 +13,10 @@ Public Class mainFrm
     End Sub
 
     Private Sub webAds_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles webAds.DocumentCompleted
-        AddHandler webAds.Document.MouseUp, AddressOf aa1
+        AddHandler webAds.Document.MouseUp, AddressOf webAdsDocument_MouseUp
     End Sub
 
-    Public Sub aa1()
+    Public Sub webAdsDocument_MouseUp()
 
     End Sub
 
