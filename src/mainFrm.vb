@@ -47,8 +47,7 @@ Public Class mainFrm
     End Sub
 
     Private Sub btnConvert_Click(sender As Object, e As EventArgs) Handles btnConvert.Click
-        Dim img As Image = imgContainer.Image
-        Dim text As String = ImageToString(img)
+        Dim text As String = ImageToString(imgContainer.Image)
         ' A real Base64 result always has a length that is a multiple of 4, so it can never equal
         ' the five-character "False" failure marker.
         If text <> "False" Then
@@ -60,19 +59,17 @@ Public Class mainFrm
     End Sub
 
     Public Function ImageToString(im As Image) As String
-        Dim ec As String = ""
+        Dim encoded As String = ""
         Try
-            Dim imgBytes As Byte()
             Dim ms As MemoryStream = New MemoryStream()
             ' RawFormat keeps the file's original encoding. With no image loaded, im is Nothing
             ' and the catch returns "False".
             im.Save(ms, im.RawFormat)
-            imgBytes = ms.ToArray()
-            ec = Convert.ToBase64String(imgBytes)
+            encoded = Convert.ToBase64String(ms.ToArray())
         Catch e As Exception
             Return "False"
         End Try
-        Return ec
+        Return encoded
     End Function
 
     Public Function IsValidImage(filename As String) As Boolean
@@ -88,8 +85,7 @@ Public Class mainFrm
     End Function
 
     Private Sub btnCopyText_Click(sender As Object, e As EventArgs) Handles btnCopyText.Click
-        Dim img As Image = imgContainer.Image
-        Dim text As String = ImageToString(img)
+        Dim text As String = ImageToString(imgContainer.Image)
         If text <> "False" Then
             My.Computer.Clipboard.SetText(text)
             MsgBox("Text Code Copied.", MsgBoxStyle.Information, "Message")
@@ -99,8 +95,7 @@ Public Class mainFrm
     End Sub
 
     Private Sub btnHtml_Click(sender As Object, e As EventArgs) Handles btnHtml.Click
-        Dim img As Image = imgContainer.Image
-        Dim text As String = ImageToString(img)
+        Dim text As String = ImageToString(imgContainer.Image)
         If text <> "False" Then
             Dim str As String = "<img src=" & """data:image/"
             Dim format As String = Path.GetExtension(imgContainer.ImageLocation)
