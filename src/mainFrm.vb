@@ -97,15 +97,12 @@ Public Class mainFrm
     Private Sub btnHtml_Click(sender As Object, e As EventArgs) Handles btnHtml.Click
         Dim text As String = ImageToString(imgContainer.Image)
         If text <> "False" Then
-            Dim str As String = "<img src=" & """data:image/"
             Dim format As String = Path.GetExtension(imgContainer.ImageLocation)
-            Dim base64 As String = ";base64,"
-            Dim encoded As String = """>"
             ' The MIME subtype is the file extension minus its dot, so ".png" gives
             ' "data:image/png;base64,..." and a name with no extension an empty subtype. This relies
             ' on ImageLocation being set by openImage_FileOk.
-            Dim combine As String = str & Mid(format, 2) & base64 & text & encoded
-            My.Computer.Clipboard.SetText(combine)
+            Dim tag As String = "<img src=""data:image/" & Mid(format, 2) & ";base64," & text & """>"
+            My.Computer.Clipboard.SetText(tag)
             MsgBox("Embed Code Copied.", MsgBoxStyle.Information, "Message")
         Else
             MsgBox("Not A Valid Image!", MsgBoxStyle.Exclamation, "Message")
